@@ -54,5 +54,6 @@ Public Class FormPapersizeDialogDemo
             MsgBox("打印份数只能为数字!")
             Exit Sub
         End If
+        CryFactory.CryDocument.PrintToPrinter(CInt(ToolStripTextBox1.Text.Trim()), False, 0, 0)
     End Sub
 End Class

@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Public Class Formmain
 
     Private Sub ButtonX2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX2.Click
-        Dim f1 As New Form1
+        Dim f1 As New FormPapersizeDialogDemo
         f1.ShowDialog()
     End Sub
 

@@ -1,0 +1,11 @@
+Public Class CrystalReportExample
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "CrystalReportExample.rpt"
+        End Get
+        Set(ByVal value As String)
+        End Set
+    End Property
+End Class
