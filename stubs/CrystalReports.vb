@@ -26,8 +26,6 @@ Namespace CrystalDecisions.CrystalReports.Engine
     End Class
 
     Public Class ReportDocument
-        Inherits System.ComponentModel.Component
-
         Public ReadOnly Property FileName As String = ""
         Public ReadOnly Property PrintOptions As New PrintOptions
 
@@ -86,9 +84,7 @@ Namespace CrystalDecisions.Windows.Forms
         End Sub
 
         Private Sub ShowReport()
-            Dim name As String = If(TypeOf _ReportSource Is CrystalDecisions.CrystalReports.Engine.ReportDocument,
-                                    CType(_ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument).ReportName(), CStr(_ReportSource))
-            Text = String.Format("Report: {0}    Zoom: {1}", name, _Zoom)
+            Text = String.Format("Report: {0}    Zoom: {1}", CType(_ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument).ReportName(), _Zoom)
             TextAlign = Drawing.ContentAlignment.MiddleCenter
         End Sub
     End Class
