@@ -43,11 +43,7 @@ Public Class LabelTests
 
             Item(label, "ToolStripTextBox1").Text = "abc"
             Dim message As String = Nothing
-            OnModal(Sub(f)
-                        message = MessageText(f)
-                        f.Close()
-                    End Sub)
-            Assert.Equal("", Printed(Sub() Item(label, "ToolStripMenuItem3").PerformClick()))
+            Assert.Equal("", Printed(Sub() message = Ui.Message(Sub() Item(label, "ToolStripMenuItem3").PerformClick())))
             Assert.Equal("打印份数只能为数字!", message)
         End Using
     End Sub
@@ -68,13 +64,8 @@ Public Class LabelTests
 
             Assert.Contains("report=CrystalReportExample.rpt copies=1 collated=False pages=0-0 paper=PaperA4 orientation=Landscape",
                             Printed(Sub() Item(label, "ToolStripMenuItemPrint").PerformClick()))
-            Dim message As String = Nothing
-            OnModal(Sub(f)
-                        message = MessageText(f)
-                        f.Close()
-                    End Sub)
-            Item(label, "ToolStripMenuItemShowDocumentInformations").PerformClick()
-            Assert.Equal("报表: " & Example & vbCrLf & "纸张大小: PaperA4" & vbCrLf & "纸张方向: Landscape", message)
+            Assert.Equal("报表: " & Example & vbCrLf & "纸张大小: PaperA4" & vbCrLf & "纸张方向: Landscape",
+                         Ui.Message(Sub() Item(label, "ToolStripMenuItemShowDocumentInformations").PerformClick()))
         End Using
     End Sub
 

@@ -24,10 +24,16 @@ Module Ui
     End Sub
 
     ''' <summary>
-    ''' The text of a message box, as Mono's message box window holds it.
+    ''' The text of the message box that act opens, read from Mono's message box window, which is then closed.
     ''' </summary>
-    Public Function MessageText(ByVal box As Form) As String
-        Return box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)
+    Public Function Message(ByVal act As Action) As String
+        Dim text As String = Nothing
+        OnModal(Sub(box)
+                    text = box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)
+                    box.Close()
+                End Sub)
+        act()
+        Return text
     End Function
 
     ''' <summary>
