@@ -35,7 +35,6 @@ Module ModMain
         Do While trd.EOF = False '是否到文档结束
             trd.Read() '读入节点
             If Not trd.IsStartElement() Then Exit Do '不是开头节点退出循环
-            Dim dd As Object = trd.GetAttribute("configinfo")
             trd.Read()
             ' Names and order must match Fun_write, or ReadElementString throws an XmlException.
             mvStr(0) = trd.ReadElementString("productname") '读节点中的下文<value>数据信息</value>
